@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents txtFa4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents txtFa3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents txtFa2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents txtFa1 As System.Windows.Forms.TextBox
+    Friend WithEvents btn4 As System.Windows.Forms.Button
+    Friend WithEvents txtTitle As System.Windows.Forms.TextBox
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents txtGcat As System.Windows.Forms.TextBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents txtGa As System.Windows.Forms.TextBox
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents txtGs As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents rtfAs1 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAa1 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAs5 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAa5 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAs4 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAa4 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAs3 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAa3 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAs2 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfAa2 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBs5 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBa5 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBs4 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBa4 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBs3 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBa3 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBs2 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBa2 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBs1 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfBa1 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCs5 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCa5 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCs4 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCa4 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCs3 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCa3 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCs2 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCa2 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCs1 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfCa1 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfDs5 As System.Windows.Forms.PictureBox
+    Friend WithEvents rtfDa5 As System.Windows.Forms.PictureBox
+End Class
