@@ -32,7 +32,7 @@ Partial Public Class Form1
         CheckScrollbarsA(txtFa5)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Sets btn1 enabled on load, before any edit has disabled it.
         btn1.Enabled = True
     End Sub 'Form1_Load

@@ -673,7 +673,7 @@ Partial Public Class Form1
         btn4.Enabled = False
     End Sub
 
-    Private Sub txtCcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAcat.TextChanged
+    Private Sub txtCcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCcat.TextChanged
         btn1.Enabled = False
         btn2.Enabled = True
         btn3.Enabled = False

@@ -93,13 +93,12 @@ Partial Public Class Form1
 #Region "Variables"
 
     'Dialogs
-    Dim ErrorDialog As Dialog1
+    Dim ErrorDialog As New Dialog1
     ''' <summary>
     ''' This field has the same name as its type, which Visual Basic allows. Inside this class,
-    ''' HTMLDialog in an expression refers to the field, not the class. The field is Nothing until
-    ''' code assigns an instance, so create the dialog before any member is used on it.
+    ''' HTMLDialog in an expression refers to the field, not the class.
     ''' </summary>
-    Dim HTMLDialog As HTMLDialog
+    Dim HTMLDialog As New HTMLDialog
 
 #End Region
 End Class
