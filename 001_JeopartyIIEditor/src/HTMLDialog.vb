@@ -62,7 +62,7 @@ Public Class HTMLDialog
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.None
-        Hide()
+        Close()
     End Sub
 
     Private Sub Cancel_Button_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cancel_Button.VisibleChanged

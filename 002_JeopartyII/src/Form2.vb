@@ -171,11 +171,11 @@ Public Class Form2
         If FinalCat = "||USED|/" Then UIpoints.Text = "T6: " & FinalForm.Wager6.Text
     End Sub
     ''' <summary>
-    ''' Hides rather than closes, so the instance and its state remain. The timer is never stopped,
-    ''' so it keeps ticking while hidden.
+    ''' Closing a form shown with ShowDialog does not dispose it, so the instance and its state
+    ''' remain. The timer is never stopped, so it keeps ticking while hidden.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Me.Hide()
+        Me.Close()
     End Sub
     Private Sub UIteam1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UIteam1.Click
         LastTeam = 1
@@ -205,7 +205,7 @@ Public Class Form2
     ''' No answer: hides without changing any score.
     ''' </summary>
     Private Sub UInoanswer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UInoanswer.Click
-        Me.Hide()
+        Me.Close()
     End Sub
     ''' <summary>
     ''' In the final round Amt is replaced by the chosen team's wager text, so Amt afterwards holds
@@ -235,10 +235,10 @@ Public Class Form2
         If LastTeam = 4 Then Team4 += Amt
         If LastTeam = 5 Then Team5 += Amt
         If LastTeam = 6 Then Team6 += Amt
-        If FinalCat <> "||USED|/" Then Me.Hide()
+        If FinalCat <> "||USED|/" Then Me.Close()
         ' Counts teams disabled at load for having no wager, so the final round closes once every
         ' wagering team has been marked correct.
-        If UIteam1.Enabled = False And UIteam2.Enabled = False And UIteam3.Enabled = False And UIteam4.Enabled = False And UIteam5.Enabled = False And UIteam6.Enabled = False Then Me.Hide()
+        If UIteam1.Enabled = False And UIteam2.Enabled = False And UIteam3.Enabled = False And UIteam4.Enabled = False And UIteam5.Enabled = False And UIteam6.Enabled = False Then Me.Close()
     End Sub
     ''' <summary>
     ''' Does not look up a wager. It deducts the current Amt, which in the final round is the last
@@ -281,7 +281,7 @@ Public Class Form2
     ''' These keys ignore whether a team label is enabled.
     ''' </summary>
     Private Sub WebBrowser1_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles WebBrowser1.PreviewKeyDown
-        If e.KeyCode = Keys.D0 Then Me.Hide()
+        If e.KeyCode = Keys.D0 Then Me.Close()
         If e.KeyCode = Keys.D1 Then
             LastTeam = 1
             pUIteam1()
@@ -323,7 +323,7 @@ Public Class Form2
             If LastTeam = 4 Then Team4 += Amt
             If LastTeam = 5 Then Team5 += Amt
             If LastTeam = 6 Then Team6 += Amt
-            Me.Hide()
+            Me.Close()
         End If
         ' N deducts only. The highlight stays and the form stays open.
         If e.KeyCode = Keys.N Then
