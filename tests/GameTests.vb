@@ -6,7 +6,7 @@ Imports Jeoparty_II
 ''' </summary>
 Public Class GameTests
 
-    Private Shared Function StartGame(ByVal content As String) As Form1
+    Friend Shared Function StartGame(ByVal content As String) As Form1
         Dim dir As String = TempFolder()
         File.WriteAllText(Path.Combine(dir, "default.jp2"), content)
         Environment.CurrentDirectory = dir

@@ -10,6 +10,7 @@ Imports System.Threading
 Module UI
 
     <ThreadStatic> Private failure As Exception
+    <ThreadStatic> Private handled As List(Of Form)
 
     ''' <summary>
     ''' Runs body on a new STA thread, closes what it left open, and rethrows its first failure.
@@ -39,15 +40,18 @@ Module UI
     ''' shows it. A failing act closes that form, so the test goes on to report it.
     ''' </summary>
     Sub OnShown(Of T As Form)(ByVal act As Action(Of T), Optional ByVal match As Func(Of T, Boolean) = Nothing)
+        If handled Is Nothing Then handled = New List(Of Form)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 Dim found As T = Nothing
                 For Each f As Form In Application.OpenForms
-                    If TypeOf f Is T AndAlso f.Visible AndAlso (match Is Nothing OrElse match(CType(f, T))) Then found = CType(f, T) : Exit For
+                    If TypeOf f Is T AndAlso f.Visible AndAlso Not handled.Contains(f) AndAlso (match Is Nothing OrElse match(CType(f, T))) Then found = CType(f, T) : Exit For
                 Next
                 If found Is Nothing Then Return
                 timer.Dispose()
+                handled.Add(found)
+                AddHandler found.VisibleChanged, Sub() If Not found.Visible Then handled.Remove(found)
                 Try
                     act(found)
                 Catch ex As Exception
