@@ -74,12 +74,8 @@ Public Class EditorTests
 
     <Fact>
     Public Sub UpgradesOlderPresentations()
-        Dim clues As New List(Of String)
-        For Each c As Char In "ABCDEF"
-            For i As Integer = 1 To 5
-                clues.Add(i * 100 & "| " & If(c & i = "B2", "DD ", "") & "Clue " & c & i)
-            Next
-        Next
+        ' The clue lines of the 2.8.0 board, with their answers.
+        Dim clues As List(Of String) = New List(Of String)(Presentation().Split(CChar(vbLf))).GetRange(8, 30)
         Dim categories As String() = {"Alpha", "Beta", "Gamma", "Delta", "Epsilon", "Zeta"}
         ' 2.3.0: a header, the title, the categories, and clues with answers but no final round.
         Run(Sub()
@@ -87,7 +83,7 @@ Public Class EditorTests
                 Dim file As String = Path.Combine(TempFolder(), "old.jp2")
                 Dim lines As New List(Of String) From {"[Jeoparty II 2.3.0]", "Old"}
                 lines.AddRange(categories)
-                lines.AddRange(clues.ConvertAll(Function(clue) clue & "|| Answer"))
+                lines.AddRange(clues)
                 IO.File.WriteAllText(file, String.Join(vbLf, lines) & vbLf)
                 Dim titles As New List(Of String)
                 OnFileDialog(file)
@@ -97,14 +93,14 @@ Public Class EditorTests
                 Assert.Equal("Old", editor.txtTitle.Text)
                 Assert.Equal("Clue B2", editor.txtBs2.Text)
                 Assert.True(editor.chkBdd2.Checked)
-                Assert.Equal("Answer", editor.txtFa5.Text)
+                Assert.Equal("Answer F5", editor.txtFa5.Text)
             End Sub)
         ' 2.2.0 and earlier: no header or title, and clues without answers.
         Run(Sub()
                 Dim editor As Form1 = StartEditor()
                 Dim file As String = Path.Combine(TempFolder(), "older.jp2")
                 Dim lines As New List(Of String)(categories)
-                lines.AddRange(clues)
+                lines.AddRange(clues.ConvertAll(Function(clue) clue.Substring(0, clue.IndexOf("||"))))
                 IO.File.WriteAllText(file, String.Join(vbLf, lines) & vbLf)
                 Dim titles As New List(Of String)
                 OnFileDialog(file)

@@ -23,7 +23,7 @@ Module UI
                                 Catch ex As Exception
                                     failure = If(failure, ex)
                                 End Try
-                For Each f As Form In New ArrayList(Application.OpenForms)
+                                For Each f As Form In New ArrayList(Application.OpenForms)
                                     f.Dispose()
                                 Next
                                 caught = failure
