@@ -93,7 +93,6 @@ Public Class GameTests
                                       Click(clue.UInoanswer)
                                   End Sub)
                 Click(board.a3)
-                Raise(board, "OnActivated", EventArgs.Empty)
                 Assert.Equal("200", board.t1.Text)
                 Assert.Equal("-200", board.t2.Text)
             End Sub)

@@ -644,7 +644,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated, MyBase.EnabledChanged
         t1.Text = Team1
         t2.Text = Team2
         t3.Text = Team3
