@@ -241,11 +241,19 @@ Public Class Form2
         If UIteam1.Enabled = False And UIteam2.Enabled = False And UIteam3.Enabled = False And UIteam4.Enabled = False And UIteam5.Enabled = False And UIteam6.Enabled = False Then Me.Close()
     End Sub
     ''' <summary>
-    ''' Does not look up a wager. It deducts the current Amt, which in the final round is the last
-    ''' wager taken by a Correct, or Amt as it was on entry. The form stays open so another team can
+    ''' In the final round Amt is replaced by the chosen team's wager text, as Correct does, and that
+    ''' wager is deducted; outside it the current Amt is. The form stays open so another team can
     ''' answer, and the team stays enabled.
     ''' </summary>
     Private Sub UIincorrect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UIincorrect.Click
+        If FinalCat = "||USED|/" Then
+            If LastTeam = 1 Then Amt = FinalForm.Wager1.Text
+            If LastTeam = 2 Then Amt = FinalForm.Wager2.Text
+            If LastTeam = 3 Then Amt = FinalForm.Wager3.Text
+            If LastTeam = 4 Then Amt = FinalForm.Wager4.Text
+            If LastTeam = 5 Then Amt = FinalForm.Wager5.Text
+            If LastTeam = 6 Then Amt = FinalForm.Wager6.Text
+        End If
         If subtract = True Then
             If LastTeam = 1 Then Team1 -= Amt
             If LastTeam = 2 Then Team2 -= Amt
@@ -327,6 +335,14 @@ Public Class Form2
         End If
         ' N deducts only. The highlight stays and the form stays open.
         If e.KeyCode = Keys.N Then
+            If FinalCat = "||USED|/" Then
+                If LastTeam = 1 Then Amt = FinalForm.Wager1.Text
+                If LastTeam = 2 Then Amt = FinalForm.Wager2.Text
+                If LastTeam = 3 Then Amt = FinalForm.Wager3.Text
+                If LastTeam = 4 Then Amt = FinalForm.Wager4.Text
+                If LastTeam = 5 Then Amt = FinalForm.Wager5.Text
+                If LastTeam = 6 Then Amt = FinalForm.Wager6.Text
+            End If
             If subtract = True Then
                 If LastTeam = 1 Then Team1 -= Amt
                 If LastTeam = 2 Then Team2 -= Amt
