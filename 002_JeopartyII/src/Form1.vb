@@ -831,7 +831,7 @@ Public Class Form1
         Else
             Me.form3.rdoUIdisable.Checked = False
         End If
-        form3.ShowDialog()
+        If form3.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If form3.btnA1.BackColor = Color.DarkGray Then
             a1.Enabled = False
         Else
