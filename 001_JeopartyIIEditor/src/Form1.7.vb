@@ -10,20 +10,21 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn2.Click
 
-        ' The six category tabs get their plain captions back. A caption with an asterisk marks a
-        ' tab holding a fault. The padding here matches the marked form, so the two captions
-        ' differ only by the asterisk.
+        ' The six category tabs and the final prompt tab get their plain captions back. A caption
+        ' with an asterisk marks a tab holding a fault. The padding here matches the marked form,
+        ' so the two captions differ only by the asterisk.
         TabPage1.Text = "  Category 1  "
         TabPage2.Text = "  Category 2  "
         TabPage3.Text = "  Category 3  "
         TabPage4.Text = "  Category 4  "
         TabPage5.Text = "  Category 5  "
         TabPage6.Text = "  Category 6  "
+        TabPage7.Text = "  Final Prompt  "
 
         ' White is the unmarked colour. Every check below only ever sets Salmon, so without this
         ' reset a field corrected since the previous click would stay marked. This reset covers
-        ' the title, the six category names, and the points, prompt and answer boxes of categories
-        ' 1 to 6.
+        ' the title, the six category names, the points, prompt and answer boxes of categories
+        ' 1 to 6, and the final category, prompt and answer boxes.
         txtTitle.BackColor = System.Drawing.Color.White
         txtAcat.BackColor = System.Drawing.Color.White
         txtBcat.BackColor = System.Drawing.Color.White
@@ -121,6 +122,9 @@ Partial Public Class Form1
         txtFa3.BackColor = System.Drawing.Color.White
         txtFa4.BackColor = System.Drawing.Color.White
         txtFa5.BackColor = System.Drawing.Color.White
+        txtGcat.BackColor = System.Drawing.Color.White
+        txtGs.BackColor = System.Drawing.Color.White
+        txtGa.BackColor = System.Drawing.Color.White
 
         ' Leading spaces are stripped from the thirty prompt boxes before any emptiness test, so a
         ' prompt of only spaces becomes "" and counts as missing. The stripped text is written
