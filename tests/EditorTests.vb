@@ -124,6 +124,7 @@ Public Class EditorTests
                 editor.txtBcat.Text = "A<B"
                 editor.txtCpoints1.Text = "abc"
                 editor.txtCs1.Text = "Clue C1"
+                editor.txtGa.Text = ""
                 Dim asked As Boolean = False
                 OnShown(Of Dialog1)(Sub(errors)
                                         asked = True
@@ -138,6 +139,8 @@ Public Class EditorTests
                 Assert.Equal(Drawing.Color.Salmon, editor.txtCcat.BackColor)
                 Assert.Equal("  Category 1*  ", editor.TabPage1.Text)
                 Assert.Equal("  Category 2*  ", editor.TabPage2.Text)
+                Assert.Equal(Drawing.Color.Salmon, editor.txtGa.BackColor)
+                Assert.Equal("  Final Prompt*  ", editor.TabPage7.Text)
                 Assert.Equal(Drawing.Color.White, editor.txtAs1.BackColor)
                 Assert.False(editor.btn3.Enabled)
 
@@ -145,8 +148,11 @@ Public Class EditorTests
                 editor.txtAs4.Text = "Clue A4"
                 editor.txtBcat.Text = ""
                 editor.txtCs1.Text = ""
+                editor.txtGa.Text = "Paris"
                 Click(editor.btn2)
                 Assert.Equal("  Category 1  ", editor.TabPage1.Text)
+                Assert.Equal("  Final Prompt  ", editor.TabPage7.Text)
+                Assert.Equal(Drawing.Color.White, editor.txtGa.BackColor)
                 Assert.True(editor.btn3.Enabled)
                 Assert.True(editor.btn4.Enabled)
                 ' An edit anywhere, Category 3's title too, asks for a new check.

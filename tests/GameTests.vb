@@ -132,6 +132,12 @@ Public Class GameTests
                                         Click(options.OK_Button)
                                     End Sub)
                 Click(board.Panel1)
+                ' Cancel keeps the points as they were.
+                OnShown(Of Dialog1)(Sub(options)
+                                        options.t4.Text = "77"
+                                        Click(options.Cancel_Button)
+                                    End Sub)
+                Click(board.Panel1)
                 Assert.False(board.a1.Enabled)
                 Assert.True(board.a2.Enabled)
                 Assert.Equal("250", board.t4.Text)
@@ -150,18 +156,31 @@ Public Class GameTests
                 OnShown(Of Final)(Sub(final)
                                       category = final.Label1.Text
                                       final.Wager1.Text = "500"
+                                      final.Wager2.Text = "200"
                                       Click(final.Label1)
                                   End Sub)
+                Module1.subtract = True
                 OnShown(Of Form2)(Sub(clue)
                                       ' Teams without a wager can't be picked.
-                                      Assert.False(clue.UIteam2.Enabled)
+                                      Assert.False(clue.UIteam3.Enabled)
+                                      ' Incorrect and N deduct the team's own wager, first or after
+                                      ' another team's Correct.
+                                      Click(clue.UIteam2)
+                                      Click(clue.UIincorrect)
+                                      Assert.Equal(-200, Module1.Team2)
                                       Click(clue.UIteam1)
                                       Assert.Equal("T1: 500", clue.UIpoints.Text)
+                                      Click(clue.UIcorrect)
+                                      Raise(clue.WebBrowser1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.D2))
+                                      Raise(clue.WebBrowser1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.N))
+                                      Assert.Equal(-400, Module1.Team2)
+                                      Click(clue.UIteam2)
                                       Click(clue.UIcorrect)
                                   End Sub)
                 Click(board.Button7)
                 Assert.Equal("Capitals", category)
                 Assert.Equal(500, Module1.Team1)
+                Assert.Equal(-200, Module1.Team2)
                 Assert.False(board.Button7.Enabled)
                 Assert.EndsWith("<center>Capital of France", CachePage("jp2_view.htm"))
             End Sub)
