@@ -247,6 +247,13 @@ Public Class EditorTests
                                        End Sub)
                 Click(editor.rtfAs1)
                 Assert.Equal("<CENTER><B>Big</B></CENTER><BR>" & vbCrLf & "<I>Two</I>", editor.txtAs1.Text)
+                ' Each of two paragraphs with the same alignment is closed.
+                OnShown(Of HTMLDialog)(Sub(dialog)
+                                           dialog.HtmlEditorControl1.Text = "<P align=right>One</P>" & vbCrLf & "<P>Two</P>" & vbCrLf & "<P align=right>Three</P>"
+                                           Click(dialog.OK_Button)
+                                       End Sub)
+                Click(editor.rtfAs2)
+                Assert.Equal("<RIGHT>One</RIGHT><BR>" & vbCrLf & "Two<BR>" & vbCrLf & "<RIGHT>Three</RIGHT>", editor.txtAs2.Text)
                 OnShown(Of HTMLDialog)(Sub(dialog)
                                            dialog.HtmlEditorControl1.Text = "<B>Other</B>"
                                            Click(dialog.Cancel_Button)

@@ -14,22 +14,22 @@ Public Class HTMLDialog
             RTFrefer.Text = RTFrefer.Text.Replace("</EM>", "</I>")
         Loop
         Do While RTFrefer.Text.Contains("<P align=left>")
-            RTFrefer.Text = RTFrefer.Text.Replace("<P align=left>", "<LEFT>")
-            Dim strArea As Integer = RTFrefer.Text.IndexOf("<LEFT>")
+            Dim strArea As Integer = RTFrefer.Text.IndexOf("<P align=left>")
+            RTFrefer.Text = Replace(RTFrefer.Text, "<P align=left>", "<LEFT>", 1, 1)
             Dim endArea As Integer = RTFrefer.Text.IndexOf("</P>", strArea)
             ' Mid is 1-based but IndexOf is 0-based: with "</P>" at index 10, Mid(…, 1, 10) keeps
             ' characters 0–9 and Mid(…, 15) resumes at index 14, dropping the 4-character "</P>".
             RTFrefer.Text = Mid(RTFrefer.Text, 1, endArea) + "</LEFT>" + Mid(RTFrefer.Text, endArea + 5)
         Loop
         Do While RTFrefer.Text.Contains("<P align=center>")
-            RTFrefer.Text = RTFrefer.Text.Replace("<P align=center>", "<CENTER>")
-            Dim strArea As Integer = RTFrefer.Text.IndexOf("<CENTER>")
+            Dim strArea As Integer = RTFrefer.Text.IndexOf("<P align=center>")
+            RTFrefer.Text = Replace(RTFrefer.Text, "<P align=center>", "<CENTER>", 1, 1)
             Dim endArea As Integer = RTFrefer.Text.IndexOf("</P>", strArea)
             RTFrefer.Text = Mid(RTFrefer.Text, 1, endArea) + "</CENTER>" + Mid(RTFrefer.Text, endArea + 5)
         Loop
         Do While RTFrefer.Text.Contains("<P align=right>")
-            RTFrefer.Text = RTFrefer.Text.Replace("<P align=right>", "<RIGHT>")
-            Dim strArea As Integer = RTFrefer.Text.IndexOf("<RIGHT>")
+            Dim strArea As Integer = RTFrefer.Text.IndexOf("<P align=right>")
+            RTFrefer.Text = Replace(RTFrefer.Text, "<P align=right>", "<RIGHT>", 1, 1)
             Dim endArea As Integer = RTFrefer.Text.IndexOf("</P>", strArea)
             RTFrefer.Text = Mid(RTFrefer.Text, 1, endArea) + "</RIGHT>" + Mid(RTFrefer.Text, endArea + 5)
         Loop
