@@ -79,7 +79,7 @@ Public Class GameTests
                 Dim board As Form1 = StartGame(Presentation())
                 Module1.subtract = True
                 OnShown(Of Form2)(Sub(clue)
-                                      Raise(clue.WebBrowser1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.D2))
+                                      Key(clue, Keys.D2)
                                       Click(clue.UIincorrect)
                                       Click(clue.UIteam1)
                                       Click(clue.UIcorrect)
@@ -157,32 +157,58 @@ Public Class GameTests
                                       category = final.Label1.Text
                                       final.Wager1.Text = "500"
                                       final.Wager2.Text = "200"
+                                      final.Wager3.Text = "300"
+                                      final.Wager4.Text = "100"
+                                      final.Wager6.Text = "600"
                                       Click(final.Label1)
                                   End Sub)
                 Module1.subtract = True
+                ' Team 1 answered the last clue.
+                Module1.LastTeam = 1
                 OnShown(Of Form2)(Sub(clue)
                                       ' Teams without a wager can't be picked.
-                                      Assert.False(clue.UIteam3.Enabled)
-                                      ' Incorrect and N deduct the team's own wager, first or after
-                                      ' another team's Correct.
+                                      Assert.False(clue.UIteam5.Enabled)
+                                      ' Correct before a team is picked credits nobody.
+                                      Click(clue.UIcorrect)
+                                      Assert.Equal(0, Module1.Team1)
+                                      ' Incorrect and N deduct the team's own wager once, first or
+                                      ' after another team's Correct.
                                       Click(clue.UIteam2)
+                                      Click(clue.UIincorrect)
                                       Click(clue.UIincorrect)
                                       Assert.Equal(-200, Module1.Team2)
                                       Click(clue.UIteam1)
                                       Assert.Equal("T1: 500", clue.UIpoints.Text)
                                       Click(clue.UIcorrect)
-                                      Raise(clue.WebBrowser1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.D2))
-                                      Raise(clue.WebBrowser1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.N))
-                                      Assert.Equal(-400, Module1.Team2)
-                                      Click(clue.UIteam2)
                                       Click(clue.UIcorrect)
+                                      Assert.Equal(500, Module1.Team1)
+                                      Key(clue, Keys.D4)
+                                      Key(clue, Keys.N)
+                                      Assert.Equal(-100, Module1.Team4)
+                                      ' Y credits too, and leaves the screen open for the rest.
+                                      Key(clue, Keys.D3)
+                                      Key(clue, Keys.Y)
+                                      Assert.True(clue.Visible)
+                                      ' Keys skip a team without a wager; the screen closes once
+                                      ' every team is marked.
+                                      Key(clue, Keys.D5)
+                                      Click(clue.UIcorrect)
+                                      Click(clue.UIteam6)
+                                      Click(clue.UIcorrect)
+                                      Assert.False(clue.Visible)
                                   End Sub)
                 Click(board.Button7)
                 Assert.Equal("Capitals", category)
                 Assert.Equal(500, Module1.Team1)
                 Assert.Equal(-200, Module1.Team2)
+                Assert.Equal(300, Module1.Team3)
+                Assert.Equal(0, Module1.Team5)
                 Assert.False(board.Button7.Enabled)
                 Assert.EndsWith("<center>Capital of France", CachePage("jp2_view.htm"))
             End Sub)
+    End Sub
+
+    Private Shared Sub Key(ByVal clue As Form2, ByVal key As Keys)
+        Raise(clue.WebBrowser1, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(key))
     End Sub
 End Class

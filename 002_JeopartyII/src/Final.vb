@@ -18,6 +18,7 @@ Public Class Final
 
         ' show form
         loadForm.ShowDialog()
+        loadForm.Dispose()
 
         ' ShowDialog blocks, so this screen closes only after the viewer closes.
         Me.Close()

@@ -10,8 +10,8 @@ Public Class Form2
     End Sub
     ''' <summary>
     ''' LastTeam carries over between clues, so its highlight is restored here. In the final round
-    ''' pUIteam0 runs afterwards and clears that highlight and UIpoints, but LastTeam keeps its
-    ''' value. A Correct before picking a team therefore still credits the previous team.
+    ''' pUIteam0 runs afterwards and clears that highlight and UIpoints, and LastTeam is cleared
+    ''' too, so a Correct before picking a team credits nobody.
     ''' </summary>
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer enables Timer1 at 10000 ms, so it is already running. Stop then Start
@@ -37,9 +37,9 @@ Public Class Form2
 
         'stops users from putting in more answers
         If FinalCat = "||USED|/" Then
-            ' Teams whose wager box still reads "Wager" are disabled. This only blocks clicks:
-            ' keys 1 to 6 still select any team.
+            ' Teams whose wager box still reads "Wager" are disabled, for clicks and keys 1 to 6.
             pUIteam0()
+            LastTeam = 0
             If FinalForm.Wager1.Text = "Wager" Then UIteam1.Enabled = False
             If FinalForm.Wager2.Text = "Wager" Then UIteam2.Enabled = False
             If FinalForm.Wager3.Text = "Wager" Then UIteam3.Enabled = False
@@ -209,8 +209,9 @@ Public Class Form2
     End Sub
     ''' <summary>
     ''' In the final round Amt is replaced by the chosen team's wager text, so Amt afterwards holds
-    ''' that wager, not the clue value. The team is then disabled so it cannot be credited twice. If
-    ''' LastTeam is not 1 to 6, nothing is added, but outside the final round the form still hides.
+    ''' that wager, not the clue value. The team is then disabled and no longer chosen, so it cannot
+    ''' be credited twice. If LastTeam is not 1 to 6, nothing is added, but outside the final round
+    ''' the form still hides.
     ''' </summary>
     Private Sub UIcorrect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UIcorrect.Click
         If FinalCat = "||USED|/" Then
@@ -235,15 +236,16 @@ Public Class Form2
         If LastTeam = 4 Then Team4 += Amt
         If LastTeam = 5 Then Team5 += Amt
         If LastTeam = 6 Then Team6 += Amt
+        If FinalCat = "||USED|/" Then LastTeam = 0
         If FinalCat <> "||USED|/" Then Me.Close()
         ' Counts teams disabled at load for having no wager, so the final round closes once every
-        ' wagering team has been marked correct.
+        ' wagering team has been marked.
         If UIteam1.Enabled = False And UIteam2.Enabled = False And UIteam3.Enabled = False And UIteam4.Enabled = False And UIteam5.Enabled = False And UIteam6.Enabled = False Then Me.Close()
     End Sub
     ''' <summary>
     ''' In the final round Amt is replaced by the chosen team's wager text, as Correct does, and that
     ''' wager is deducted; outside it the current Amt is. The form stays open so another team can
-    ''' answer, and the team stays enabled.
+    ''' answer. In the final round the team is disabled and no longer chosen, so it is marked once.
     ''' </summary>
     Private Sub UIincorrect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UIincorrect.Click
         If FinalCat = "||USED|/" Then
@@ -253,6 +255,13 @@ Public Class Form2
             If LastTeam = 4 Then Amt = FinalForm.Wager4.Text
             If LastTeam = 5 Then Amt = FinalForm.Wager5.Text
             If LastTeam = 6 Then Amt = FinalForm.Wager6.Text
+
+            If LastTeam = 1 Then UIteam1.Enabled = False
+            If LastTeam = 2 Then UIteam2.Enabled = False
+            If LastTeam = 3 Then UIteam3.Enabled = False
+            If LastTeam = 4 Then UIteam4.Enabled = False
+            If LastTeam = 5 Then UIteam5.Enabled = False
+            If LastTeam = 6 Then UIteam6.Enabled = False
         End If
         If subtract = True Then
             If LastTeam = 1 Then Team1 -= Amt
@@ -262,6 +271,7 @@ Public Class Form2
             If LastTeam = 5 Then Team5 -= Amt
             If LastTeam = 6 Then Team6 -= Amt
         End If
+        If FinalCat = "||USED|/" Then LastTeam = 0
         pUIteam0()
         UIpoints.Text = Amt
 
@@ -286,36 +296,37 @@ Public Class Form2
 
     ''' <summary>
     ''' Keys arrive only while WebBrowser1 has focus, and only top-row digits match, not the keypad.
-    ''' These keys ignore whether a team label is enabled.
+    ''' Keys 1 to 6 skip a team whose label is disabled.
     ''' </summary>
     Private Sub WebBrowser1_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles WebBrowser1.PreviewKeyDown
         If e.KeyCode = Keys.D0 Then Me.Close()
-        If e.KeyCode = Keys.D1 Then
+        If e.KeyCode = Keys.D1 And UIteam1.Enabled Then
             LastTeam = 1
             pUIteam1()
         End If
-        If e.KeyCode = Keys.D2 Then
+        If e.KeyCode = Keys.D2 And UIteam2.Enabled Then
             LastTeam = 2
             pUIteam2()
         End If
-        If e.KeyCode = Keys.D3 Then
+        If e.KeyCode = Keys.D3 And UIteam3.Enabled Then
             LastTeam = 3
             pUIteam3()
         End If
-        If e.KeyCode = Keys.D4 Then
+        If e.KeyCode = Keys.D4 And UIteam4.Enabled Then
             LastTeam = 4
             pUIteam4()
         End If
-        If e.KeyCode = Keys.D5 Then
+        If e.KeyCode = Keys.D5 And UIteam5.Enabled Then
             LastTeam = 5
             pUIteam5()
         End If
-        If e.KeyCode = Keys.D6 Then
+        If e.KeyCode = Keys.D6 And UIteam6.Enabled Then
             LastTeam = 6
             pUIteam6()
         End If
 
-        ' Y differs from C: it always hides, even in the final round, and never disables the team.
+        ' Y credits as C does: in the final round it disables the team and hides only once every
+        ' team has been marked.
         If e.KeyCode = Keys.Y Then
             If FinalCat = "||USED|/" Then
                 If LastTeam = 1 Then Amt = FinalForm.Wager1.Text
@@ -324,6 +335,14 @@ Public Class Form2
                 If LastTeam = 4 Then Amt = FinalForm.Wager4.Text
                 If LastTeam = 5 Then Amt = FinalForm.Wager5.Text
                 If LastTeam = 6 Then Amt = FinalForm.Wager6.Text
+
+                If LastTeam = 1 Then UIteam1.Enabled = False
+                If LastTeam = 2 Then UIteam2.Enabled = False
+                If LastTeam = 3 Then UIteam3.Enabled = False
+                If LastTeam = 4 Then UIteam4.Enabled = False
+                If LastTeam = 5 Then UIteam5.Enabled = False
+                If LastTeam = 6 Then UIteam6.Enabled = False
+                pUIteam0()
             End If
             If LastTeam = 1 Then Team1 += Amt
             If LastTeam = 2 Then Team2 += Amt
@@ -331,9 +350,12 @@ Public Class Form2
             If LastTeam = 4 Then Team4 += Amt
             If LastTeam = 5 Then Team5 += Amt
             If LastTeam = 6 Then Team6 += Amt
-            Me.Close()
+            If FinalCat = "||USED|/" Then LastTeam = 0
+            If FinalCat <> "||USED|/" Then Me.Close()
+            If UIteam1.Enabled = False And UIteam2.Enabled = False And UIteam3.Enabled = False And UIteam4.Enabled = False And UIteam5.Enabled = False And UIteam6.Enabled = False Then Me.Close()
         End If
-        ' N deducts only. The highlight stays and the form stays open.
+        ' N deducts only. The highlight stays and the form stays open. In the final round the team
+        ' is disabled and no longer chosen, as with I.
         If e.KeyCode = Keys.N Then
             If FinalCat = "||USED|/" Then
                 If LastTeam = 1 Then Amt = FinalForm.Wager1.Text
@@ -342,6 +364,13 @@ Public Class Form2
                 If LastTeam = 4 Then Amt = FinalForm.Wager4.Text
                 If LastTeam = 5 Then Amt = FinalForm.Wager5.Text
                 If LastTeam = 6 Then Amt = FinalForm.Wager6.Text
+
+                If LastTeam = 1 Then UIteam1.Enabled = False
+                If LastTeam = 2 Then UIteam2.Enabled = False
+                If LastTeam = 3 Then UIteam3.Enabled = False
+                If LastTeam = 4 Then UIteam4.Enabled = False
+                If LastTeam = 5 Then UIteam5.Enabled = False
+                If LastTeam = 6 Then UIteam6.Enabled = False
             End If
             If subtract = True Then
                 If LastTeam = 1 Then Team1 -= Amt
@@ -352,6 +381,7 @@ Public Class Form2
                 If LastTeam = 6 Then Team6 -= Amt
 
             End If
+            If FinalCat = "||USED|/" Then LastTeam = 0
         End If
     End Sub
 End Class
