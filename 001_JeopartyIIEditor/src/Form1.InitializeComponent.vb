@@ -1,6 +1,8 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+#Region " Windows Form Designer generated code "
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
@@ -3779,5 +3781,7 @@ Partial Public Class Form1
         Me.PerformLayout()
 
     End Sub
+
+#End Region
 
 End Class
