@@ -101,4 +101,17 @@ Partial Public Class Form1
     Dim HTMLDialog As New HTMLDialog
 
 #End Region
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Sets btn1 enabled on load, before any edit has disabled it.
+        btn1.Enabled = True
+    End Sub 'Form1_Load
+
+    ''' <summary>
+    ''' Starts the link with the shell's default handler, usually the default browser. The editor
+    ''' does not wait for it.
+    ''' </summary>
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start("http://quizgames.example/assets/html/JeopartyII.htm")
+    End Sub
 End Class

@@ -2,6 +2,193 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Module1.RTFrefer is one shared reference that names the box the dialog edits. It must be
+    ''' assigned before ShowDialog, because the dialog gets no other argument, and each click
+    ''' replaces the previous value. ShowDialog is modal, so focus returns to the same box only
+    ''' after the dialog closes.
+    ''' </summary>
+    Private Sub rtfAs1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAs1.Click
+        Module1.RTFrefer = txtAs1
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    ''' <summary>
+    ''' Same pattern for the answer box, txtAa1. Each rtf button must point RTFrefer at the box that
+    ''' its own name matches.
+    ''' </summary>
+    Private Sub rtfAa1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAa1.Click
+        Module1.RTFrefer = txtAa1
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAs2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAs2.Click
+        Module1.RTFrefer = txtAs2
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAa2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAa2.Click
+        Module1.RTFrefer = txtAa2
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAs3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAs3.Click
+        Module1.RTFrefer = txtAs3
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAa3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAa3.Click
+        Module1.RTFrefer = txtAa3
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAs4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAs4.Click
+        Module1.RTFrefer = txtAs4
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAa4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAa4.Click
+        Module1.RTFrefer = txtAa4
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAs5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAs5.Click
+        Module1.RTFrefer = txtAs5
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfAa5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfAa5.Click
+        Module1.RTFrefer = txtAa5
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    ''' <summary>
+    ''' Category B buttons follow the same pattern, and so do those for C onward.
+    ''' </summary>
+    Private Sub rtfBs1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBs1.Click
+        Module1.RTFrefer = txtBs1
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBa1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBa1.Click
+        Module1.RTFrefer = txtBa1
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBs2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBs2.Click
+        Module1.RTFrefer = txtBs2
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBa2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBa2.Click
+        Module1.RTFrefer = txtBa2
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBs3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBs3.Click
+        Module1.RTFrefer = txtBs3
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBa3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBa3.Click
+        Module1.RTFrefer = txtBa3
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBs4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBs4.Click
+        Module1.RTFrefer = txtBs4
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBa4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBa4.Click
+        Module1.RTFrefer = txtBa4
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBs5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBs5.Click
+        Module1.RTFrefer = txtBs5
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfBa5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfBa5.Click
+        Module1.RTFrefer = txtBa5
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCs1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCs1.Click
+        Module1.RTFrefer = txtCs1
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCa1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCa1.Click
+        Module1.RTFrefer = txtCa1
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCs2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCs2.Click
+        Module1.RTFrefer = txtCs2
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCa2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCa2.Click
+        Module1.RTFrefer = txtCa2
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCs3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCs3.Click
+        Module1.RTFrefer = txtCs3
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCa3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCa3.Click
+        Module1.RTFrefer = txtCa3
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCs4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCs4.Click
+        Module1.RTFrefer = txtCs4
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCa4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCa4.Click
+        Module1.RTFrefer = txtCa4
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    Private Sub rtfCs5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtfCs5.Click
+        Module1.RTFrefer = txtCs5
+        HTMLDialog.ShowDialog()
+        RTFrefer.focus()
+    End Sub
+
+    ''' <summary>
     ''' Every handler in this run repeats three steps for one box: choose the target, show the
     ''' editor, then give focus back. To add a box, copy one handler and change only the box name,
     ''' keeping the steps in this order.

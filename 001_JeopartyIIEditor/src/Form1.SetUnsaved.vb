@@ -3,6 +3,194 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+#Region " Set Unsaved "
+
+    ''' <summary>
+    ''' All handlers in this region set one state: btn2 enabled, btn1, btn3 and btn4 disabled. Any
+    ''' edit therefore disables btn4 until the next save that writes a file.
+    ''' </summary>
+    Private Sub txtAcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAcat.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtApoints1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtApoints1.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtApoints2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtApoints2.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtApoints3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtApoints3.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtApoints4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtApoints4.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtApoints5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtApoints5.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtBcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBcat.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtBpoints1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBpoints1.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtBpoints2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBpoints2.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtBpoints3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBpoints3.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtBpoints4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBpoints4.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtBpoints5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBpoints5.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtCcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCcat.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtCpoints1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCpoints1.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtCpoints2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCpoints2.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtCpoints3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCpoints3.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtCpoints4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCpoints4.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtCpoints5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCpoints5.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtDcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDcat.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtDpoints1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDpoints1.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtDpoints2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDpoints2.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtDpoints3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDpoints3.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtDpoints4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDpoints4.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtDpoints5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDpoints5.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtEcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEcat.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtEpoints1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEpoints1.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
     ''' <summary>
     ''' Every edit handler in this form repeats the same four assignments, which leave btn2 as the
     ''' only enabled button of the four. The rule is copied into each handler rather than shared, so
@@ -800,5 +988,79 @@ Partial Public Class Form1
         btn4.Enabled = False
         CheckScrollbarsA(txtFa2)
     End Sub
+
+    ''' <summary>
+    ''' Every field's TextChanged handler runs these same four lines. After any edit btn2 is
+    ''' enabled, and btn1, btn3 and btn4 (the HTML view) are disabled. Keep new field handlers in
+    ''' step with this set.
+    ''' </summary>
+    Private Sub txtFa3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFa3.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+        ' Answer boxes call CheckScrollbarsA. The final clue box txtGs calls CheckScrollbarsS
+        ' instead.
+        CheckScrollbarsA(txtFa3)
+    End Sub
+
+    Private Sub txtFa4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFa4.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+        CheckScrollbarsA(txtFa4)
+    End Sub
+
+    Private Sub txtFa5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFa5.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+        CheckScrollbarsA(txtFa5)
+    End Sub
+
+    ''' <summary>
+    ''' The title drives both the window caption and the page heading built in btn4_Click.
+    ''' </summary>
+    Private Sub txtTitle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTitle.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+        Me.Text = txtTitle.Text & " - Jeoparty II Editor"
+        ' An empty title gives the bare caption instead of one that begins with " - ".
+        If txtTitle.Text = "" Then Me.Text = "Jeoparty II Editor"
+    End Sub
+
+    ''' <summary>
+    ''' Unlike txtGs and txtGa, the final category box runs no scrollbar check.
+    ''' </summary>
+    Private Sub txtGcat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGcat.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+    End Sub
+
+    Private Sub txtGs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGs.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+        ' Uses the S variant, unlike the answer boxes, which use CheckScrollbarsA.
+        CheckScrollbarsS(txtGs)
+    End Sub
+
+    Private Sub txtGa_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGa.TextChanged
+        btn1.Enabled = False
+        btn2.Enabled = True
+        btn3.Enabled = False
+        btn4.Enabled = False
+        ' The final answer box uses the same A check as the category answer boxes.
+        CheckScrollbarsA(txtGa)
+    End Sub
+
+#End Region
 
 End Class
