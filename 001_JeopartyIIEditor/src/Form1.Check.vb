@@ -226,7 +226,7 @@ Partial Public Class Form1
         Loop
 
         ' Receives converted points values only so the conversion runs; its value is never used.
-        Dim hasText As Integer
+        Dim points As Integer
         ' Starts False and is only ever set to True below, so one failing check is enough to block
         ' the normal path, however many later checks pass.
         Dim invalidentry As Boolean = False
@@ -273,13 +273,13 @@ Partial Public Class Form1
             If txtApoints1.Text = "" Then txtApoints1.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
 
             Try
-                ' hasText is given the text through Visual Basic's implicit String-to-Integer
+                ' points is given the text through Visual Basic's implicit String-to-Integer
                 ' conversion, which compiles only with Option Strict Off. The number stored in
-                ' hasText is never read. What matters is that the conversion throws on text that
+                ' points is never read. What matters is that the conversion throws on text that
                 ' is not a number, such as "abc" or "", and on a number outside the Integer range,
                 ' such as "3000000000", while "200" converts. Any replacement parse has to keep
                 ' rejecting both kinds of input.
-                hasText = txtApoints1.Text
+                points = txtApoints1.Text
             Catch
                 txtApoints1.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
             End Try
@@ -302,7 +302,7 @@ Partial Public Class Form1
             If txtApoints2.Text = "" Then txtApoints2.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
 
             Try
-                hasText = txtApoints2.Text
+                points = txtApoints2.Text
             Catch
                 txtApoints2.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
             End Try
@@ -319,7 +319,7 @@ Partial Public Class Form1
             If txtApoints3.Text = "" Then txtApoints3.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
 
             Try
-                hasText = txtApoints3.Text
+                points = txtApoints3.Text
             Catch
                 txtApoints3.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
             End Try
@@ -336,7 +336,7 @@ Partial Public Class Form1
             If txtApoints4.Text = "" Then txtApoints4.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
 
             Try
-                hasText = txtApoints4.Text
+                points = txtApoints4.Text
             Catch
                 txtApoints4.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
             End Try
@@ -353,7 +353,7 @@ Partial Public Class Form1
             If txtApoints5.Text = "" Then txtApoints5.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
 
             Try
-                hasText = txtApoints5.Text
+                points = txtApoints5.Text
             Catch
                 txtApoints5.BackColor = Color.Salmon : TabPage1.Text = "  Category 1*  " : invalidentry = True
             End Try
@@ -384,7 +384,7 @@ Partial Public Class Form1
             If txtBpoints1.Text = "" Then txtBpoints1.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
 
             Try
-                hasText = txtBpoints1.Text
+                points = txtBpoints1.Text
             Catch
                 txtBpoints1.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
             End Try
@@ -400,7 +400,7 @@ Partial Public Class Form1
             If txtBpoints2.Text = "" Then txtBpoints2.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
 
             Try
-                hasText = txtBpoints2.Text
+                points = txtBpoints2.Text
             Catch
                 txtBpoints2.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
             End Try
@@ -417,7 +417,7 @@ Partial Public Class Form1
             If txtBpoints3.Text = "" Then txtBpoints3.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
 
             Try
-                hasText = txtBpoints3.Text
+                points = txtBpoints3.Text
             Catch
                 txtBpoints3.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
             End Try
@@ -434,7 +434,7 @@ Partial Public Class Form1
             If txtBpoints4.Text = "" Then txtBpoints4.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
 
             Try
-                hasText = txtBpoints4.Text
+                points = txtBpoints4.Text
             Catch
                 txtBpoints4.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
             End Try
@@ -451,7 +451,7 @@ Partial Public Class Form1
             If txtBpoints5.Text = "" Then txtBpoints5.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
 
             Try
-                hasText = txtBpoints5.Text
+                points = txtBpoints5.Text
             Catch
                 txtBpoints5.BackColor = Color.Salmon : TabPage2.Text = "  Category 2*  " : invalidentry = True
             End Try
@@ -481,7 +481,7 @@ Partial Public Class Form1
             If txtCpoints1.Text = "" Then txtCpoints1.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
 
             Try
-                hasText = txtCpoints1.Text
+                points = txtCpoints1.Text
             Catch
                 txtCpoints1.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
             End Try
@@ -497,7 +497,7 @@ Partial Public Class Form1
             If txtCpoints2.Text = "" Then txtCpoints2.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
 
             Try
-                hasText = txtCpoints2.Text
+                points = txtCpoints2.Text
             Catch
                 txtCpoints2.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
             End Try
@@ -514,7 +514,7 @@ Partial Public Class Form1
             If txtCpoints3.Text = "" Then txtCpoints3.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
 
             Try
-                hasText = txtCpoints3.Text
+                points = txtCpoints3.Text
             Catch
                 txtCpoints3.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
             End Try
@@ -531,7 +531,7 @@ Partial Public Class Form1
             If txtCpoints4.Text = "" Then txtCpoints4.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
 
             Try
-                hasText = txtCpoints4.Text
+                points = txtCpoints4.Text
             Catch
                 txtCpoints4.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
             End Try
@@ -548,7 +548,7 @@ Partial Public Class Form1
             If txtCpoints5.Text = "" Then txtCpoints5.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
 
             Try
-                hasText = txtCpoints5.Text
+                points = txtCpoints5.Text
             Catch
                 txtCpoints5.BackColor = Color.Salmon : TabPage3.Text = "  Category 3*  " : invalidentry = True
             End Try
@@ -578,7 +578,7 @@ Partial Public Class Form1
             If txtDpoints1.Text = "" Then txtDpoints1.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
 
             Try
-                hasText = txtDpoints1.Text
+                points = txtDpoints1.Text
             Catch
                 txtDpoints1.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
             End Try
@@ -595,7 +595,7 @@ Partial Public Class Form1
             If txtDpoints2.Text = "" Then txtDpoints2.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
 
             Try
-                hasText = txtDpoints2.Text
+                points = txtDpoints2.Text
             Catch
                 txtDpoints2.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
             End Try
@@ -612,7 +612,7 @@ Partial Public Class Form1
             If txtDpoints3.Text = "" Then txtDpoints3.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
 
             Try
-                hasText = txtDpoints3.Text
+                points = txtDpoints3.Text
             Catch
                 txtDpoints3.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
             End Try
@@ -629,7 +629,7 @@ Partial Public Class Form1
             If txtDpoints4.Text = "" Then txtDpoints4.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
 
             Try
-                hasText = txtDpoints4.Text
+                points = txtDpoints4.Text
             Catch
                 txtDpoints4.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
             End Try
@@ -646,7 +646,7 @@ Partial Public Class Form1
             If txtDpoints5.Text = "" Then txtDpoints5.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
 
             Try
-                hasText = txtDpoints5.Text
+                points = txtDpoints5.Text
             Catch
                 txtDpoints5.BackColor = Color.Salmon : TabPage4.Text = "  Category 4*  " : invalidentry = True
             End Try
@@ -676,7 +676,7 @@ Partial Public Class Form1
             If txtEpoints1.Text = "" Then txtEpoints1.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
 
             Try
-                hasText = txtEpoints1.Text
+                points = txtEpoints1.Text
             Catch
                 txtEpoints1.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
             End Try
@@ -693,7 +693,7 @@ Partial Public Class Form1
             If txtEpoints2.Text = "" Then txtEpoints2.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
 
             Try
-                hasText = txtEpoints2.Text
+                points = txtEpoints2.Text
             Catch
                 txtEpoints2.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
             End Try
@@ -710,7 +710,7 @@ Partial Public Class Form1
             If txtEpoints3.Text = "" Then txtEpoints3.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
 
             Try
-                hasText = txtEpoints3.Text
+                points = txtEpoints3.Text
             Catch
                 txtEpoints3.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
             End Try
@@ -727,7 +727,7 @@ Partial Public Class Form1
             If txtEpoints4.Text = "" Then txtEpoints4.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
 
             Try
-                hasText = txtEpoints4.Text
+                points = txtEpoints4.Text
             Catch
                 txtEpoints4.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
             End Try
@@ -744,7 +744,7 @@ Partial Public Class Form1
             If txtEpoints5.Text = "" Then txtEpoints5.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
 
             Try
-                hasText = txtEpoints5.Text
+                points = txtEpoints5.Text
             Catch
                 txtEpoints5.BackColor = Color.Salmon : TabPage5.Text = "  Category 5*  " : invalidentry = True
             End Try
@@ -774,7 +774,7 @@ Partial Public Class Form1
             If txtFpoints1.Text = "" Then txtFpoints1.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
 
             Try
-                hasText = txtFpoints1.Text
+                points = txtFpoints1.Text
             Catch
                 txtFpoints1.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
             End Try
@@ -791,7 +791,7 @@ Partial Public Class Form1
             If txtFpoints2.Text = "" Then txtFpoints2.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
 
             Try
-                hasText = txtFpoints2.Text
+                points = txtFpoints2.Text
             Catch
                 txtFpoints2.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
             End Try
@@ -808,7 +808,7 @@ Partial Public Class Form1
             If txtFpoints3.Text = "" Then txtFpoints3.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
 
             Try
-                hasText = txtFpoints3.Text
+                points = txtFpoints3.Text
             Catch
                 txtFpoints3.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
             End Try
@@ -825,7 +825,7 @@ Partial Public Class Form1
             If txtFpoints4.Text = "" Then txtFpoints4.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
 
             Try
-                hasText = txtFpoints4.Text
+                points = txtFpoints4.Text
             Catch
                 txtFpoints4.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
             End Try
@@ -842,7 +842,7 @@ Partial Public Class Form1
             If txtFpoints5.Text = "" Then txtFpoints5.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
 
             Try
-                hasText = txtFpoints5.Text
+                points = txtFpoints5.Text
             Catch
                 txtFpoints5.BackColor = Color.Salmon : TabPage6.Text = "  Category 6*  " : invalidentry = True
             End Try

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' the categories A to F, 8 to 37 the thirty clues (A1..A5, then B1..B5 and so on through F5),
     ''' and 38 the final round. A file with fewer than 39 lines throws at the first missing index.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
+    Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
         Dim diaOpen As New OpenFileDialog
         diaOpen.Filter = "Jeoparty Presentations|*.jp2"
         diaOpen.Title = "Open Presentation"
