@@ -1,7 +1,7 @@
 Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim form3 As New Dialog1
+    Dim optionsDialog As New Dialog1
     Private QDB(5, 4, 1) As String
     Public FinalQ As String
 
@@ -655,352 +655,352 @@ Public Class Form1
 
     Private Sub Panel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.Click
         If a1.Enabled = True Then
-            Me.form3.btnA1.BackColor = Color.LightGray
+            Me.optionsDialog.btnA1.BackColor = Color.LightGray
         Else
-            Me.form3.btnA1.BackColor = Color.DarkGray
+            Me.optionsDialog.btnA1.BackColor = Color.DarkGray
         End If
         If a2.Enabled = True Then
-            Me.form3.btnA2.BackColor = Color.LightGray
+            Me.optionsDialog.btnA2.BackColor = Color.LightGray
         Else
-            Me.form3.btnA2.BackColor = Color.DarkGray
+            Me.optionsDialog.btnA2.BackColor = Color.DarkGray
         End If
         If a3.Enabled = True Then
-            Me.form3.btnA3.BackColor = Color.LightGray
+            Me.optionsDialog.btnA3.BackColor = Color.LightGray
         Else
-            Me.form3.btnA3.BackColor = Color.DarkGray
+            Me.optionsDialog.btnA3.BackColor = Color.DarkGray
         End If
         If a4.Enabled = True Then
-            Me.form3.btnA4.BackColor = Color.LightGray
+            Me.optionsDialog.btnA4.BackColor = Color.LightGray
         Else
-            Me.form3.btnA4.BackColor = Color.DarkGray
+            Me.optionsDialog.btnA4.BackColor = Color.DarkGray
         End If
         If a5.Enabled = True Then
-            Me.form3.btnA5.BackColor = Color.LightGray
+            Me.optionsDialog.btnA5.BackColor = Color.LightGray
         Else
-            Me.form3.btnA5.BackColor = Color.DarkGray
+            Me.optionsDialog.btnA5.BackColor = Color.DarkGray
         End If
         If b1.Enabled = True Then
-            Me.form3.btnB1.BackColor = Color.LightGray
+            Me.optionsDialog.btnB1.BackColor = Color.LightGray
         Else
-            Me.form3.btnB1.BackColor = Color.DarkGray
+            Me.optionsDialog.btnB1.BackColor = Color.DarkGray
         End If
         If b2.Enabled = True Then
-            Me.form3.btnB2.BackColor = Color.LightGray
+            Me.optionsDialog.btnB2.BackColor = Color.LightGray
         Else
-            Me.form3.btnB2.BackColor = Color.DarkGray
+            Me.optionsDialog.btnB2.BackColor = Color.DarkGray
         End If
         If b3.Enabled = True Then
-            Me.form3.btnB3.BackColor = Color.LightGray
+            Me.optionsDialog.btnB3.BackColor = Color.LightGray
         Else
-            Me.form3.btnB3.BackColor = Color.DarkGray
+            Me.optionsDialog.btnB3.BackColor = Color.DarkGray
         End If
         If b4.Enabled = True Then
-            Me.form3.btnB4.BackColor = Color.LightGray
+            Me.optionsDialog.btnB4.BackColor = Color.LightGray
         Else
-            Me.form3.btnB4.BackColor = Color.DarkGray
+            Me.optionsDialog.btnB4.BackColor = Color.DarkGray
         End If
         If b5.Enabled = True Then
-            Me.form3.btnB5.BackColor = Color.LightGray
+            Me.optionsDialog.btnB5.BackColor = Color.LightGray
         Else
-            Me.form3.btnB5.BackColor = Color.DarkGray
+            Me.optionsDialog.btnB5.BackColor = Color.DarkGray
         End If
         If c1.Enabled = True Then
-            Me.form3.btnC1.BackColor = Color.LightGray
+            Me.optionsDialog.btnC1.BackColor = Color.LightGray
         Else
-            Me.form3.btnC1.BackColor = Color.DarkGray
+            Me.optionsDialog.btnC1.BackColor = Color.DarkGray
         End If
         If c2.Enabled = True Then
-            Me.form3.btnC2.BackColor = Color.LightGray
+            Me.optionsDialog.btnC2.BackColor = Color.LightGray
         Else
-            Me.form3.btnC2.BackColor = Color.DarkGray
+            Me.optionsDialog.btnC2.BackColor = Color.DarkGray
         End If
         If c3.Enabled = True Then
-            Me.form3.btnC3.BackColor = Color.LightGray
+            Me.optionsDialog.btnC3.BackColor = Color.LightGray
         Else
-            Me.form3.btnC3.BackColor = Color.DarkGray
+            Me.optionsDialog.btnC3.BackColor = Color.DarkGray
         End If
         If c4.Enabled = True Then
-            Me.form3.btnC4.BackColor = Color.LightGray
+            Me.optionsDialog.btnC4.BackColor = Color.LightGray
         Else
-            Me.form3.btnC4.BackColor = Color.DarkGray
+            Me.optionsDialog.btnC4.BackColor = Color.DarkGray
         End If
         If c5.Enabled = True Then
-            Me.form3.btnC5.BackColor = Color.LightGray
+            Me.optionsDialog.btnC5.BackColor = Color.LightGray
         Else
-            Me.form3.btnC5.BackColor = Color.DarkGray
+            Me.optionsDialog.btnC5.BackColor = Color.DarkGray
         End If
         If d1.Enabled = True Then
-            Me.form3.btnD1.BackColor = Color.LightGray
+            Me.optionsDialog.btnD1.BackColor = Color.LightGray
         Else
-            Me.form3.btnD1.BackColor = Color.DarkGray
+            Me.optionsDialog.btnD1.BackColor = Color.DarkGray
         End If
         If d2.Enabled = True Then
-            Me.form3.btnD2.BackColor = Color.LightGray
+            Me.optionsDialog.btnD2.BackColor = Color.LightGray
         Else
-            Me.form3.btnD2.BackColor = Color.DarkGray
+            Me.optionsDialog.btnD2.BackColor = Color.DarkGray
         End If
         If d3.Enabled = True Then
-            Me.form3.btnD3.BackColor = Color.LightGray
+            Me.optionsDialog.btnD3.BackColor = Color.LightGray
         Else
-            Me.form3.btnD3.BackColor = Color.DarkGray
+            Me.optionsDialog.btnD3.BackColor = Color.DarkGray
         End If
         If d4.Enabled = True Then
-            Me.form3.btnD4.BackColor = Color.LightGray
+            Me.optionsDialog.btnD4.BackColor = Color.LightGray
         Else
-            Me.form3.btnD4.BackColor = Color.DarkGray
+            Me.optionsDialog.btnD4.BackColor = Color.DarkGray
         End If
         If d5.Enabled = True Then
-            Me.form3.btnD5.BackColor = Color.LightGray
+            Me.optionsDialog.btnD5.BackColor = Color.LightGray
         Else
-            Me.form3.btnD5.BackColor = Color.DarkGray
+            Me.optionsDialog.btnD5.BackColor = Color.DarkGray
         End If
         If e1.Enabled = True Then
-            Me.form3.btnE1.BackColor = Color.LightGray
+            Me.optionsDialog.btnE1.BackColor = Color.LightGray
         Else
-            Me.form3.btnE1.BackColor = Color.DarkGray
+            Me.optionsDialog.btnE1.BackColor = Color.DarkGray
         End If
         If e2.Enabled = True Then
-            Me.form3.btnE2.BackColor = Color.LightGray
+            Me.optionsDialog.btnE2.BackColor = Color.LightGray
         Else
-            Me.form3.btnE2.BackColor = Color.DarkGray
+            Me.optionsDialog.btnE2.BackColor = Color.DarkGray
         End If
         If e3.Enabled = True Then
-            Me.form3.btnE3.BackColor = Color.LightGray
+            Me.optionsDialog.btnE3.BackColor = Color.LightGray
         Else
-            Me.form3.btnE3.BackColor = Color.DarkGray
+            Me.optionsDialog.btnE3.BackColor = Color.DarkGray
         End If
         If e4.Enabled = True Then
-            Me.form3.btnE4.BackColor = Color.LightGray
+            Me.optionsDialog.btnE4.BackColor = Color.LightGray
         Else
-            Me.form3.btnE4.BackColor = Color.DarkGray
+            Me.optionsDialog.btnE4.BackColor = Color.DarkGray
         End If
         If e5.Enabled = True Then
-            Me.form3.btnE5.BackColor = Color.LightGray
+            Me.optionsDialog.btnE5.BackColor = Color.LightGray
         Else
-            Me.form3.btnE5.BackColor = Color.DarkGray
+            Me.optionsDialog.btnE5.BackColor = Color.DarkGray
         End If
         If f1.Enabled = True Then
-            Me.form3.btnF1.BackColor = Color.LightGray
+            Me.optionsDialog.btnF1.BackColor = Color.LightGray
         Else
-            Me.form3.btnF1.BackColor = Color.DarkGray
+            Me.optionsDialog.btnF1.BackColor = Color.DarkGray
         End If
         If f2.Enabled = True Then
-            Me.form3.btnF2.BackColor = Color.LightGray
+            Me.optionsDialog.btnF2.BackColor = Color.LightGray
         Else
-            Me.form3.btnF2.BackColor = Color.DarkGray
+            Me.optionsDialog.btnF2.BackColor = Color.DarkGray
         End If
         If f3.Enabled = True Then
-            Me.form3.btnF3.BackColor = Color.LightGray
+            Me.optionsDialog.btnF3.BackColor = Color.LightGray
         Else
-            Me.form3.btnF3.BackColor = Color.DarkGray
+            Me.optionsDialog.btnF3.BackColor = Color.DarkGray
         End If
         If f4.Enabled = True Then
-            Me.form3.btnF4.BackColor = Color.LightGray
+            Me.optionsDialog.btnF4.BackColor = Color.LightGray
         Else
-            Me.form3.btnF4.BackColor = Color.DarkGray
+            Me.optionsDialog.btnF4.BackColor = Color.DarkGray
         End If
         If f5.Enabled = True Then
-            Me.form3.btnF5.BackColor = Color.LightGray
+            Me.optionsDialog.btnF5.BackColor = Color.LightGray
         Else
-            Me.form3.btnF5.BackColor = Color.DarkGray
+            Me.optionsDialog.btnF5.BackColor = Color.DarkGray
         End If
-        Me.form3.t1.Text = Team1
-        Me.form3.t2.Text = Team2
-        Me.form3.t3.Text = Team3
-        Me.form3.t4.Text = Team4
-        Me.form3.t5.Text = Team5
-        Me.form3.t6.Text = Team6
-        Me.form3.time.Text = Module1.time / 1000
+        Me.optionsDialog.t1.Text = Team1
+        Me.optionsDialog.t2.Text = Team2
+        Me.optionsDialog.t3.Text = Team3
+        Me.optionsDialog.t4.Text = Team4
+        Me.optionsDialog.t5.Text = Team5
+        Me.optionsDialog.t6.Text = Team6
+        Me.optionsDialog.time.Text = Module1.time / 1000
         If subtract = True Then
-            Me.form3.rdoSubtract.Checked = True
+            Me.optionsDialog.rdoSubtract.Checked = True
         Else
-            Me.form3.rdoDisable.Checked = True
+            Me.optionsDialog.rdoDisable.Checked = True
         End If
         If UIsetting = 0 Then
-            Me.form3.rdoUIshowalways.Checked = True
+            Me.optionsDialog.rdoUIshowalways.Checked = True
         Else
-            Me.form3.rdoUIshowalways.Checked = False
+            Me.optionsDialog.rdoUIshowalways.Checked = False
         End If
         If UIsetting = 1 Then
-            Me.form3.rdoUIshowonmouse.Checked = True
+            Me.optionsDialog.rdoUIshowonmouse.Checked = True
         Else
-            Me.form3.rdoUIshowonmouse.Checked = False
+            Me.optionsDialog.rdoUIshowonmouse.Checked = False
         End If
         If UIsetting = 2 Then
-            Me.form3.rdoUIdisable.Checked = True
+            Me.optionsDialog.rdoUIdisable.Checked = True
         Else
-            Me.form3.rdoUIdisable.Checked = False
+            Me.optionsDialog.rdoUIdisable.Checked = False
         End If
-        If form3.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        If form3.btnA1.BackColor = Color.DarkGray Then
+        If optionsDialog.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If optionsDialog.btnA1.BackColor = Color.DarkGray Then
             a1.Enabled = False
         Else
             a1.Enabled = True
         End If
-        If form3.btnA2.BackColor = Color.DarkGray Then
+        If optionsDialog.btnA2.BackColor = Color.DarkGray Then
             a2.Enabled = False
         Else
             a2.Enabled = True
         End If
-        If form3.btnA3.BackColor = Color.DarkGray Then
+        If optionsDialog.btnA3.BackColor = Color.DarkGray Then
             a3.Enabled = False
         Else
             a3.Enabled = True
         End If
-        If form3.btnA4.BackColor = Color.DarkGray Then
+        If optionsDialog.btnA4.BackColor = Color.DarkGray Then
             a4.Enabled = False
         Else
             a4.Enabled = True
         End If
-        If form3.btnA5.BackColor = Color.DarkGray Then
+        If optionsDialog.btnA5.BackColor = Color.DarkGray Then
             a5.Enabled = False
         Else
             a5.Enabled = True
         End If
-        If form3.btnB1.BackColor = Color.DarkGray Then
+        If optionsDialog.btnB1.BackColor = Color.DarkGray Then
             b1.Enabled = False
         Else
             b1.Enabled = True
         End If
-        If form3.btnB2.BackColor = Color.DarkGray Then
+        If optionsDialog.btnB2.BackColor = Color.DarkGray Then
             b2.Enabled = False
         Else
             b2.Enabled = True
         End If
-        If form3.btnB3.BackColor = Color.DarkGray Then
+        If optionsDialog.btnB3.BackColor = Color.DarkGray Then
             b3.Enabled = False
         Else
             b3.Enabled = True
         End If
-        If form3.btnB4.BackColor = Color.DarkGray Then
+        If optionsDialog.btnB4.BackColor = Color.DarkGray Then
             b4.Enabled = False
         Else
             b4.Enabled = True
         End If
-        If form3.btnB5.BackColor = Color.DarkGray Then
+        If optionsDialog.btnB5.BackColor = Color.DarkGray Then
             b5.Enabled = False
         Else
             b5.Enabled = True
         End If
-        If form3.btnC1.BackColor = Color.DarkGray Then
+        If optionsDialog.btnC1.BackColor = Color.DarkGray Then
             c1.Enabled = False
         Else
             c1.Enabled = True
         End If
-        If form3.btnC2.BackColor = Color.DarkGray Then
+        If optionsDialog.btnC2.BackColor = Color.DarkGray Then
             c2.Enabled = False
         Else
             c2.Enabled = True
         End If
-        If form3.btnC3.BackColor = Color.DarkGray Then
+        If optionsDialog.btnC3.BackColor = Color.DarkGray Then
             c3.Enabled = False
         Else
             c3.Enabled = True
         End If
-        If form3.btnC4.BackColor = Color.DarkGray Then
+        If optionsDialog.btnC4.BackColor = Color.DarkGray Then
             c4.Enabled = False
         Else
             c4.Enabled = True
         End If
-        If form3.btnC5.BackColor = Color.DarkGray Then
+        If optionsDialog.btnC5.BackColor = Color.DarkGray Then
             c5.Enabled = False
         Else
             c5.Enabled = True
         End If
-        If form3.btnD1.BackColor = Color.DarkGray Then
+        If optionsDialog.btnD1.BackColor = Color.DarkGray Then
             d1.Enabled = False
         Else
             d1.Enabled = True
         End If
-        If form3.btnD2.BackColor = Color.DarkGray Then
+        If optionsDialog.btnD2.BackColor = Color.DarkGray Then
             d2.Enabled = False
         Else
             d2.Enabled = True
         End If
-        If form3.btnD3.BackColor = Color.DarkGray Then
+        If optionsDialog.btnD3.BackColor = Color.DarkGray Then
             d3.Enabled = False
         Else
             d3.Enabled = True
         End If
-        If form3.btnD4.BackColor = Color.DarkGray Then
+        If optionsDialog.btnD4.BackColor = Color.DarkGray Then
             d4.Enabled = False
         Else
             d4.Enabled = True
         End If
-        If form3.btnD5.BackColor = Color.DarkGray Then
+        If optionsDialog.btnD5.BackColor = Color.DarkGray Then
             d5.Enabled = False
         Else
             d5.Enabled = True
         End If
-        If form3.btnE1.BackColor = Color.DarkGray Then
+        If optionsDialog.btnE1.BackColor = Color.DarkGray Then
             e1.Enabled = False
         Else
             e1.Enabled = True
         End If
-        If form3.btnE2.BackColor = Color.DarkGray Then
+        If optionsDialog.btnE2.BackColor = Color.DarkGray Then
             e2.Enabled = False
         Else
             e2.Enabled = True
         End If
-        If form3.btnE3.BackColor = Color.DarkGray Then
+        If optionsDialog.btnE3.BackColor = Color.DarkGray Then
             e3.Enabled = False
         Else
             e3.Enabled = True
         End If
-        If form3.btnE4.BackColor = Color.DarkGray Then
+        If optionsDialog.btnE4.BackColor = Color.DarkGray Then
             e4.Enabled = False
         Else
             e4.Enabled = True
         End If
-        If form3.btnE5.BackColor = Color.DarkGray Then
+        If optionsDialog.btnE5.BackColor = Color.DarkGray Then
             e5.Enabled = False
         Else
             e5.Enabled = True
         End If
-        If form3.btnF1.BackColor = Color.DarkGray Then
+        If optionsDialog.btnF1.BackColor = Color.DarkGray Then
             f1.Enabled = False
         Else
             f1.Enabled = True
         End If
-        If form3.btnF2.BackColor = Color.DarkGray Then
+        If optionsDialog.btnF2.BackColor = Color.DarkGray Then
             f2.Enabled = False
         Else
             f2.Enabled = True
         End If
-        If form3.btnF3.BackColor = Color.DarkGray Then
+        If optionsDialog.btnF3.BackColor = Color.DarkGray Then
             f3.Enabled = False
         Else
             f3.Enabled = True
         End If
-        If form3.btnF4.BackColor = Color.DarkGray Then
+        If optionsDialog.btnF4.BackColor = Color.DarkGray Then
             f4.Enabled = False
         Else
             f4.Enabled = True
         End If
-        If form3.btnF5.BackColor = Color.DarkGray Then
+        If optionsDialog.btnF5.BackColor = Color.DarkGray Then
             f5.Enabled = False
         Else
             f5.Enabled = True
         End If
-        Team1 = form3.t1.Text
-        Team2 = form3.t2.Text
-        Team3 = form3.t3.Text
-        Team4 = form3.t4.Text
-        Team5 = form3.t5.Text
-        Team6 = form3.t6.Text
-        Module1.time = form3.time.Text * 1000
-        If form3.rdoSubtract.Checked = True Then
+        Team1 = optionsDialog.t1.Text
+        Team2 = optionsDialog.t2.Text
+        Team3 = optionsDialog.t3.Text
+        Team4 = optionsDialog.t4.Text
+        Team5 = optionsDialog.t5.Text
+        Team6 = optionsDialog.t6.Text
+        Module1.time = optionsDialog.time.Text * 1000
+        If optionsDialog.rdoSubtract.Checked = True Then
             Module1.subtract = True
         Else
             Module1.subtract = False
         End If
-        If form3.rdoUIshowalways.Checked = True Then
+        If optionsDialog.rdoUIshowalways.Checked = True Then
             UIsetting = 0
         End If
-        If form3.rdoUIshowonmouse.Checked = True Then
+        If optionsDialog.rdoUIshowonmouse.Checked = True Then
             UIsetting = 1
         End If
-        If form3.rdoUIdisable.Checked = True Then
+        If optionsDialog.rdoUIdisable.Checked = True Then
             UIsetting = 2
         End If
         t1.Text = Team1
