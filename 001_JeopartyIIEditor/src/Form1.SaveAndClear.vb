@@ -1,9 +1,3 @@
-Imports System.IO
-Imports System.Drawing.Image
-Imports System.Media.SoundPlayer
-Imports System.Media
-Imports System.Runtime.CompilerServices
-Imports System.Security.Cryptography
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,3 @@
-Imports Microsoft.VisualBasic.FileIO.FileSystem
-Imports System.IO
-
 Partial Public Class Form1
     Inherits Form
 
